@@ -62,22 +62,15 @@ Public Class GenerallPayrollDataSetTests
         Dim data As GenerallPayrollDataSet = New GenerallPayrollDataSet()
         Dim seen As List(Of String) = New List(Of String)()
         Dim rows As List(Of GenerallPayrollDataSet.GenPayFinalRow) = New List(Of GenerallPayrollDataSet.GenPayFinalRow)()
-        AddHandler data.GenPayFinal.GenPayFinalRowChanging, Sub(sender As Object, e As GenerallPayrollDataSet.GenPayFinalRowChangeEvent)
-                                                                seen.Add("Changing " & e.Action.ToString())
-                                                                rows.Add(e.Row)
-                                                            End Sub
-        AddHandler data.GenPayFinal.GenPayFinalRowChanged, Sub(sender As Object, e As GenerallPayrollDataSet.GenPayFinalRowChangeEvent)
-                                                               seen.Add("Changed " & e.Action.ToString())
-                                                               rows.Add(e.Row)
-                                                           End Sub
-        AddHandler data.GenPayFinal.GenPayFinalRowDeleting, Sub(sender As Object, e As GenerallPayrollDataSet.GenPayFinalRowChangeEvent)
-                                                                seen.Add("Deleting " & e.Action.ToString())
-                                                                rows.Add(e.Row)
-                                                            End Sub
-        AddHandler data.GenPayFinal.GenPayFinalRowDeleted, Sub(sender As Object, e As GenerallPayrollDataSet.GenPayFinalRowChangeEvent)
-                                                               seen.Add("Deleted " & e.Action.ToString())
-                                                               rows.Add(e.Row)
-                                                           End Sub
+        Dim record As Func(Of String, GenerallPayrollDataSet.GenPayFinalRowChangeEventHandler) =
+            Function(name As String) Sub(sender As Object, e As GenerallPayrollDataSet.GenPayFinalRowChangeEvent)
+                                         seen.Add(name & " " & e.Action.ToString())
+                                         rows.Add(e.Row)
+                                     End Sub
+        AddHandler data.GenPayFinal.GenPayFinalRowChanging, record("Changing")
+        AddHandler data.GenPayFinal.GenPayFinalRowChanged, record("Changed")
+        AddHandler data.GenPayFinal.GenPayFinalRowDeleting, record("Deleting")
+        AddHandler data.GenPayFinal.GenPayFinalRowDeleted, record("Deleted")
 
         Dim row As GenerallPayrollDataSet.GenPayFinalRow = Me.AddRow(data, "P-001", "Maria Santos", 29300)
         row.Delete()
